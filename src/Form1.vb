@@ -18,7 +18,7 @@ Public Class Form1
         ' The second argument is the caption. vbCrLf pairs leave blank lines between the
         ' paragraphs.
         MessageBox.Show("     For kids - a treasure hunt: " & vbCrLf & vbCrLf _
-& "Treasure was buried but we don't know where.  We do have a map and some" _
+& "Treasure was buried but we don't know where.  We do have a map and some " _
 & "measurements from the treasure to 4 points on the map. Can you find the " _
 & "position of the treasure within a metre, so we don't have to dig an enormous hole? " & vbCrLf & vbCrLf _
  & "     For uni students:  " & vbCrLf & " " & vbCrLf _

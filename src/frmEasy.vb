@@ -3,7 +3,7 @@ Public Class frmEasy
 
  Private Sub LinkLabelInst_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabelInst.LinkClicked
   MessageBox.Show("We know the distances from the treasure to four points on the map. The distances " + _
-        "are from counting walking paces and the coordinates are scaled off a map.So this " + _
+        "are from counting walking paces and the coordinates are scaled off a map. So this " + _
         "problem is a distance resection." + vbCrLf + vbCrLf + _
         "        Given Data:" + vbCrLf + _
         "Horizontal distances are measured from point T to 4 points with known coordinates.  Assume the observations are " + _

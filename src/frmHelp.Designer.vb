@@ -31,7 +31,7 @@ Partial Class frmHelp
         Me.RichTextHelp.Location = New System.Drawing.Point(12, 12)
         Me.RichTextHelp.Name = "RichTextHelp"
         Me.RichTextHelp.ReadOnly = True
-        Me.RichTextHelp.Size = New System.Drawing.Size(460, 290)
+        Me.RichTextHelp.Size = New System.Drawing.Size(460, 200)
         Me.RichTextHelp.TabIndex = 0
         Me.RichTextHelp.Text = "Getting close to the treasure" & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(10) & _
             "For each point the residual is v = C - O: the value calculated from your coordinates of T, less the observed value." & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(10) & _
@@ -44,7 +44,7 @@ Partial Class frmHelp
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.White
-        Me.ClientSize = New System.Drawing.Size(484, 314)
+        Me.ClientSize = New System.Drawing.Size(484, 224)
         Me.Controls.Add(Me.RichTextHelp)
         Me.MaximizeBox = False
         Me.Name = "frmHelp"

@@ -16,17 +16,18 @@ Public Class GameTests
     Public Sub MenuExplainsWhyAndAbout()
         Dim menu = StartMenu()
 
-        Assert.Equal({"Why play the game?"}, Captions(Sub() ClickLink(menu, "LinkLabelWhy")))
-        Assert.Equal({"About the game"}, Captions(Sub() ClickLink(menu, "LinkLabelAbout")))
+        Assert.Equal({"Why play the game?"}, ClickLink(menu, "LinkLabelWhy"))
+        Assert.Equal({"About the game"}, ClickLink(menu, "LinkLabelAbout"))
     End Sub
 
     <Fact>
     Public Sub MenuOpensEachLevelAndStaysOpen()
         Dim menu = StartMenu()
 
-        ClickLink(menu, "LinkLabelE")
-        ClickLink(menu, "LinkLabelM")
-        ClickLink(menu, "LinkLabelH")
+        ' A level opened as a modal dialog would be read and closed.
+        Assert.Empty(ClickLink(menu, "LinkLabelE"))
+        Assert.Empty(ClickLink(menu, "LinkLabelM"))
+        Assert.Empty(ClickLink(menu, "LinkLabelH"))
 
         Assert.All({"frmEasy", "frmModerate", "frmHardest"}, Sub(name) Assert.True(OpenForm(name).Visible))
         Assert.True(menu.Visible)
@@ -97,14 +98,14 @@ Public Class GameTests
     <Fact>
     Public Sub EachLevelGivesItsInstructions()
         Dim easy = OpenLevel("LinkLabelE", "frmEasy")
-        Assert.Equal({"Instructions for the easiest level"}, Captions(Sub() ClickLink(easy, "LinkLabelInst")))
-        Assert.Equal({"Graph Symbols"}, Captions(Sub() ClickLink(easy, "LinkLabelGS")))
+        Assert.Equal({"Instructions for the easiest level"}, ClickLink(easy, "LinkLabelInst"))
+        Assert.Equal({"Graph Symbols"}, ClickLink(easy, "LinkLabelGS"))
 
         Dim moderate = OpenLevel("LinkLabelM", "frmModerate")
-        Assert.Equal({"Instructions for moderate level"}, Captions(Sub() ClickLink(moderate, "LinkLabel3")))
+        Assert.Equal({"Instructions for moderate level"}, ClickLink(moderate, "LinkLabel3"))
 
         Dim hardest = OpenLevel("LinkLabelH", "frmHardest")
-        Assert.Equal({"Instructions for the hardest level"}, Captions(Sub() ClickLink(hardest, "LlblInst")))
+        Assert.Equal({"Instructions for the hardest level"}, ClickLink(hardest, "LlblInst"))
     End Sub
 
     <Fact>

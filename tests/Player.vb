@@ -32,15 +32,20 @@ Public Module Player
         Return OpenForm(name)
     End Function
 
-    ''' <summary>A LinkLabel has no PerformClick, so its protected OnLinkClicked raises the event.</summary>
-    Public Sub ClickLink(form As Form, name As String)
+    ''' <summary>
+    ''' Clicks the named link and returns the captions of the modal forms that it showed. A LinkLabel
+    ''' has no PerformClick, so its protected OnLinkClicked raises the event.
+    ''' </summary>
+    Public Function ClickLink(form As Form, name As String) As List(Of String)
         Dim link As LinkLabel = form.Controls(name)
-        GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.Instance Or BindingFlags.NonPublic) _
-            .Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
-        Application.DoEvents()
-    End Sub
+        Dim onLinkClicked = GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.Instance Or BindingFlags.NonPublic)
+        Return Captions(Sub() onLinkClicked.Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))}))
+    End Function
 
-    ''' <summary>Runs action and returns the captions of the modal message boxes it showed, closing each.</summary>
+    ''' <summary>
+    ''' Runs action and returns the captions of the modal forms, message boxes among them, that it
+    ''' showed; a timer reads and closes each.
+    ''' </summary>
     Public Function Captions(action As Action) As List(Of String)
         Dim seen As New List(Of String)
         Dim timer As New Timer With {.Interval = 100}
@@ -54,6 +59,7 @@ Public Module Player
             End Sub
         timer.Start()
         action()
+        Application.DoEvents()
         timer.Dispose()
         Return seen
     End Function
