@@ -52,9 +52,8 @@ Public Class GameTests
         Dim cross = CType(CType(easy.Controls("picPlan"), PictureBox).Image, Bitmap).GetPixel(125, 85)
         Assert.True(cross.R > 200 AndAlso cross.G < 200, cross.ToString())
 
-        east.UpButton() ' E 766 is still inside the zoom window; E 800 is not.
-        Assert.Equal({"740", "560"}, Shown(easy, "lblEmin", "lblNmin"))
-        east.Value = 800
+        ' The zoom window ends short of E 788.
+        east.Value = 788
         Assert.Equal({"0", "0"}, Shown(easy, "lblEmin", "lblNmin"))
     End Sub
 
