@@ -83,7 +83,7 @@ Public Class frmEasy
   lblVC.Visible = True
   sumvv += (d - 590) ^ 2
   d = Math.Sqrt((1190 - CType(txtEasting.Text, Double)) ^ 2 + (250 - CType(txtNorthing.Text, Double)) ^ 2)
-  lblCD.Text = FN(d, 10, 1)
+  lblCD.Text = FN(d, 8, 1)
   lblCD.Visible = True
   lblVD.Text = FN(d - 538, 6, 1)
   lblVD.Visible = True
@@ -158,6 +158,7 @@ errHandle:
 
   Dim grafix As Graphics
   Dim image As New Bitmap(picPlan.Width, picPlan.Height)
+  If picPlan.Image IsNot Nothing Then picPlan.Image.Dispose()
   picPlan.Image = image
   grafix = Graphics.FromImage(image)
   grafix.SmoothingMode = Drawing2D.SmoothingMode.AntiAlias
@@ -219,6 +220,11 @@ errHandle:
   grafix.DrawLine(gcPen, x1, y1 - 4, x1, y1 + 4)
 
   grafix.Dispose()
+  cyanPen.Dispose()
+  penRed.Dispose()
+  penBlack.Dispose()
+  penPurp.Dispose()
+  f.Dispose()
   Me.Cursor = Cursors.Default
   ' Axis labels are reset here because zoomPlot overwrites them with the zoomed range.
   lblEmax.Text = "East →      1250"
@@ -254,6 +260,7 @@ errHandlerPlan:
 
   Dim grafix As Graphics
   Dim image As New Bitmap(picPlan.Width, picPlan.Height)
+  If picPlan.Image IsNot Nothing Then picPlan.Image.Dispose()
   picPlan.Image = image
   grafix = Graphics.FromImage(image)
   grafix.SmoothingMode = Drawing2D.SmoothingMode.AntiAlias
@@ -295,6 +302,10 @@ errHandlerPlan:
   grafix.DrawLine(gcPen, x2 - 4, y2, x2 + 4, y2)
   grafix.DrawLine(gcPen, x2, y2 - 4, x2, y2 + 4)
   grafix.Dispose()
+  cyanPen.Dispose()
+  penRed.Dispose()
+  penBlack.Dispose()
+  penPurp.Dispose()
   Me.Cursor = Cursors.Default
   lblEmax.Text = "East →       790"
   lblEmin.Text = "740"
