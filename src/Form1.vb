@@ -57,11 +57,7 @@ Public Class Form1
 
     End Sub
 
-    ''' <summary>
-    ''' The Handles clause wires this to LinkLabelM, not the method name. Renaming the control means
-    ''' updating Handles.
-    ''' </summary>
-    Private Sub LinkLabel6_LinkClicked(ByVal sender As Object, _
+    Private Sub LinkLabelM_LinkClicked(ByVal sender As Object, _
     ByVal e As LinkLabelLinkClickedEventArgs) Handles LinkLabelM.LinkClicked
 
         ' This uses the VB default form instance. A second click re-shows the same form, and once
